@@ -8,6 +8,9 @@ Imports System.Data.OleDb
 Partial Public Class PrintArtistReport
     Inherits System.Windows.Forms.Form
 
+    ' The database, made from 17-06.sql beside the program.
+    Private Const DatabaseFile As String = "17-06.mdb"
+
     Public Shared Sub Main()
         Application.Run(New PrintArtistReport())
     End Sub
@@ -25,7 +28,7 @@ Partial Public Class PrintArtistReport
     Private Sub PrintArtistReport_Load(ByVal sender As Object, _
             ByVal e As EventArgs) Handles MyBase.Load
 
-        Dim cnART As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=D:\Books\AccessCookBook2003\ch17\17-06.mdb")
+        Dim cnART As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DatabaseFile)
         Dim sql As String = "SELECT ArtistId, ArtistName FROM tblArtists " & _
             "ORDER BY ArtistName"
         Dim da As New OleDbDataAdapter(sql, cnArt)
@@ -42,6 +45,19 @@ Partial Public Class PrintArtistReport
             .ValueMember = "ArtistId"
         End With
 
+    End Sub
+
+    Private Sub cmdRunReport_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim acc As Access.Application = _
+            CType(CreateObject("Access.Application"), Access.Application)
+        acc.OpenCurrentDatabase(IO.Path.GetFullPath(DatabaseFile))
+        If chkPreview.Checked Then
+            acc.DoCmd.OpenReport("rptArtist", Access.AcView.acViewPreview, OpenArgs:=cboArtist.SelectedValue)
+            acc.Visible = True
+        Else
+            acc.DoCmd.OpenReport("rptArtist", Access.AcView.acViewNormal, OpenArgs:=cboArtist.SelectedValue)
+            acc.Quit()
+        End If
     End Sub
 
 End Class
