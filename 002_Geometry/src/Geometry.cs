@@ -1,5 +1,4 @@
 using System;
-using Microsoft.VisualBasic.CompilerServices;
 namespace Geometry
 {
     public class Circle
@@ -27,7 +26,7 @@ namespace Geometry
             Circle circle = this;
             // Area is pi times radius squared; a radius of 2 gives about 12.566. Negative radii
             // are not rejected and square to a positive area.
-            return Math.Pow(circle.Radius, 2.0) * Conversions.ToDouble(Math.PI);
+            return Math.Pow(circle.Radius, 2.0) * Math.PI;
         }
 
         public double Circumference()
@@ -35,7 +34,7 @@ namespace Geometry
             Circle circle = this;
             // Circumference is two pi times the radius; a radius of 2 gives about 12.566, matching
             // the area only at that radius.
-            return 2.0 * circle.Radius * Conversions.ToDouble(Math.PI);
+            return 2.0 * circle.Radius * Math.PI;
         }
     }
 
