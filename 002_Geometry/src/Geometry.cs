@@ -23,18 +23,16 @@ namespace Geometry
 
         public double Area()
         {
-            Circle circle = this;
             // Area is pi times radius squared; a radius of 2 gives about 12.566. Negative radii
             // are not rejected and square to a positive area.
-            return Math.Pow(circle.Radius, 2.0) * Math.PI;
+            return Math.Pow(Radius, 2.0) * Math.PI;
         }
 
         public double Circumference()
         {
-            Circle circle = this;
             // Circumference is two pi times the radius; a radius of 2 gives about 12.566, matching
             // the area only at that radius.
-            return 2.0 * circle.Radius * Math.PI;
+            return 2.0 * Radius * Math.PI;
         }
     }
 
