@@ -28,7 +28,7 @@ Partial Public Class PrintArtistReport
     Private Sub PrintArtistReport_Load(ByVal sender As Object, _
             ByVal e As EventArgs) Handles MyBase.Load
 
-        Dim cnART As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DatabaseFile)
+        Dim cnArt As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DatabaseFile)
         Dim sql As String = "SELECT ArtistId, ArtistName FROM tblArtists " & _
             "ORDER BY ArtistName"
         Dim da As New OleDbDataAdapter(sql, cnArt)
